@@ -38,6 +38,15 @@ Public Module common
 
 
     ''' <summary>
+    ''' Drops SSL checking: every later request in the application accepts the service's
+    ''' certificate.
+    ''' </summary>
+    Public Sub ukiniSSL()
+        System.Net.ServicePointManager.ServerCertificateValidationCallback = Function(sender, certificate, chain, sslPolicyErrors) True
+    End Sub
+
+
+    ''' <summary>
     ''' Setting SecurityProtocol replaces the process-wide value with TLS 1.2 only, for every later
     ''' request in the application, not just this one.
     ''' </summary>

@@ -47,6 +47,38 @@ Public Module common
 
 
     ''' <summary>
+    ''' The text of the running assembly's attribute, or "" when it is not set or matches no member.
+    ''' </summary>
+    Public Function getAssAtribute(ByVal currAtribute As assAtributes) As String
+        Dim currAssembly As Reflection.Assembly = Reflection.Assembly.GetExecutingAssembly()
+        getAssAtribute = ""
+        Select Case currAtribute
+            Case assAtributes.AssemblyCopyrightAttribute
+                getAssAtribute = Reflection.CustomAttributeExtensions.GetCustomAttribute(Of Reflection.AssemblyCopyrightAttribute)(currAssembly)?.Copyright
+            Case assAtributes.AssemblyCultureAttribute
+                getAssAtribute = Reflection.CustomAttributeExtensions.GetCustomAttribute(Of Reflection.AssemblyCultureAttribute)(currAssembly)?.Culture
+            Case assAtributes.AssemblyDescriptionAttribute
+                getAssAtribute = Reflection.CustomAttributeExtensions.GetCustomAttribute(Of Reflection.AssemblyDescriptionAttribute)(currAssembly)?.Description
+            Case assAtributes.AssemblyInformationalVersionAttribute
+                getAssAtribute = Reflection.CustomAttributeExtensions.GetCustomAttribute(Of Reflection.AssemblyInformationalVersionAttribute)(currAssembly)?.InformationalVersion
+            Case assAtributes.AssemblyName
+                getAssAtribute = currAssembly.GetName().Name
+            Case assAtributes.AssemblyProductAttribute
+                getAssAtribute = Reflection.CustomAttributeExtensions.GetCustomAttribute(Of Reflection.AssemblyProductAttribute)(currAssembly)?.Product
+            Case assAtributes.AssemblyTitleAttribute
+                getAssAtribute = Reflection.CustomAttributeExtensions.GetCustomAttribute(Of Reflection.AssemblyTitleAttribute)(currAssembly)?.Title
+            Case assAtributes.AssemblyTrademarkAttribute
+                getAssAtribute = Reflection.CustomAttributeExtensions.GetCustomAttribute(Of Reflection.AssemblyTrademarkAttribute)(currAssembly)?.Trademark
+            Case assAtributes.AssemblyVersionAttribute
+                getAssAtribute = currAssembly.GetName().Version.ToString()
+            Case assAtributes.AssemblyCompanyAttribute
+                getAssAtribute = Reflection.CustomAttributeExtensions.GetCustomAttribute(Of Reflection.AssemblyCompanyAttribute)(currAssembly)?.Company
+        End Select
+        If IsNothing(getAssAtribute) Then getAssAtribute = ""
+    End Function
+
+
+    ''' <summary>
     ''' Setting SecurityProtocol replaces the process-wide value with TLS 1.2 only, for every later
     ''' request in the application, not just this one.
     ''' </summary>

@@ -80,6 +80,28 @@ Public Class frmMain
             btnTestConn.Enabled = False
         End If
     End Sub
+    Private Sub txtApiKey_DoubleClick(sender As Object, e As EventArgs) Handles txtApiKey.DoubleClick, txtLBO.DoubleClick, txtBZK.DoubleClick, txtJMBG.DoubleClick
+        Try
+            CType(sender, TextBox).Text = Clipboard.GetText()
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    Private Sub IzlazToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IzlazToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub OStomisuToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OStomisuToolStripMenuItem.Click
+        MsgBox(getAssAtribute(assAtributes.AssemblyTitleAttribute) & vbCrLf &
+               "Verzija: " & getAssAtribute(assAtributes.AssemblyVersionAttribute) & vbCrLf &
+               getAssAtribute(assAtributes.AssemblyCompanyAttribute), MsgBoxStyle.Information, "peltenex RFZO Web servis")
+    End Sub
+
+    Private Sub PomoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PomoToolStripMenuItem.Click
+        Help.ShowHelp(Me, peltenexHelpProvider.HelpNamespace)
+    End Sub
+
     Private Sub clearUcResponces()
         UcOneResponce1.clearYourSelf()
         UcOneResponceRIL1.clearYourSelf()

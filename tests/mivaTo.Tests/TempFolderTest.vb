@@ -7,10 +7,10 @@ Public MustInherit Class TempFolderTest
     Implements IDisposable
 
     Private ReadOnly oldFolder As String = Environment.CurrentDirectory
+    Private ReadOnly folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
     Protected ReadOnly iniFileName As String = "peltenexRFZOWebService.INI"
 
     Protected Sub New()
-        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
         IO.Directory.CreateDirectory(folder)
         Environment.CurrentDirectory = folder
     End Sub
@@ -27,6 +27,7 @@ Public MustInherit Class TempFolderTest
             f.Dispose()
         Next
         Environment.CurrentDirectory = oldFolder
+        IO.Directory.Delete(folder, True)
     End Sub
 
 End Class

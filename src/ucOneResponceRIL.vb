@@ -73,7 +73,7 @@ Public Class ucOneResponceRIL
             Me.Refresh()
 
         Catch ex As Exception
-
+            Me.txtGreska.Text = ex.Message
         End Try
 
     End Sub

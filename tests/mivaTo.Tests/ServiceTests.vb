@@ -59,6 +59,10 @@ Public Class ServiceTests
             rows(1))
         Assert.Equal(2, rows.Length)
         Assert.Equal(1, f.TabControl1.SelectedIndex)
+
+        ' A failed lookup hands on a response without its list of doctors: the tab says so.
+        f.UcOneResponceRIL1.fillForm(New classes.IzabraniLekarResponse, "", Now, Now, 0)
+        Assert.NotEqual("", f.UcOneResponceRIL1.txtGreska.Text)
     End Sub
 
 End Class

@@ -9,7 +9,7 @@ Imports mivaTo.classes
 
 ''' <summary>
 ''' Talks to the health insurance fund web service. Every function here starts from an empty
-''' response object and returns it unchanged on any failure, so callers must check the fields.
+''' response object and returns it unchanged when the call fails, so callers must check the fields.
 ''' </summary>
 Public Module common
 
@@ -193,12 +193,15 @@ Public Module common
                     Dim resultString As String = sr.ReadToEnd()
 
                     ' The reply is next written to zk_FResponse.json in the current working
-                    ' directory, overwriting it on each call. If that write throws, the catch
-                    ' drops the reply already read and the empty object is returned.
+                    ' directory, overwriting it on each call. If that write throws, the reply
+                    ' already read is still parsed and returned.
                     sr.Close()
 
                     'zapamti odgovor
-                    IO.File.WriteAllText("zk_FResponse.json", resultString)
+                    Try
+                        IO.File.WriteAllText("zk_FResponse.json", resultString)
+                    Catch Ex As Exception
+                    End Try
 
                     Dim objRoot As classes.GetInsuranceDataFResponse = (New JavaScriptSerializer()).Deserialize(Of classes.GetInsuranceDataFResponse)(resultString)
 
@@ -270,12 +273,15 @@ Public Module common
                     Dim sr As IO.StreamReader = New IO.StreamReader(respStream, Encoding.UTF8)
                     Dim resultString As String = sr.ReadToEnd()
 
-                    ' Same ordering as the other lookup: if the file write below fails, the parsed
-                    ' reply is lost and the empty object is returned.
+                    ' Same ordering as the other lookup: if the file write below fails, the reply
+                    ' is still parsed and returned.
                     sr.Close()
 
                     'zapamti odgovor
-                    IO.File.WriteAllText("zk_obveznik_FObvResponse.json", resultString)
+                    Try
+                        IO.File.WriteAllText("zk_obveznik_FObvResponse.json", resultString)
+                    Catch Ex As Exception
+                    End Try
 
                     Dim objRoot As classes.GetInsuranceDataFObvResponse = (New JavaScriptSerializer()).Deserialize(Of classes.GetInsuranceDataFObvResponse)(resultString)
 

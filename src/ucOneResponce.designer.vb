@@ -29,7 +29,7 @@ Partial Class ucOneResponce
         Me.Label17 = New System.Windows.Forms.Label()
         Me.txtFilijala = New System.Windows.Forms.TextBox()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.BzkBox = New System.Windows.Forms.TextBox()
+        Me.txtBZK = New System.Windows.Forms.TextBox()
         Me.txtPrezime = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.txtIme = New System.Windows.Forms.TextBox()
@@ -61,7 +61,7 @@ Partial Class ucOneResponce
         Me.txtOO = New System.Windows.Forms.TextBox()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.txtIspostava = New System.Windows.Forms.TextBox()
-        Me.JmbgBox = New System.Windows.Forms.TextBox()
+        Me.txtJMBG = New System.Windows.Forms.TextBox()
         Me.Label8 = New System.Windows.Forms.Label()
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.txtJMBGNosioca = New System.Windows.Forms.TextBox()
@@ -83,11 +83,11 @@ Partial Class ucOneResponce
         Me.Label11 = New System.Windows.Forms.Label()
         Me.txtDrzavaNaziv = New System.Windows.Forms.TextBox()
         Me.Label14 = New System.Windows.Forms.Label()
-        Me.CountryCodeBox = New System.Windows.Forms.TextBox()
+        Me.txtDrzavaOznaka = New System.Windows.Forms.TextBox()
         Me.Label18 = New System.Windows.Forms.Label()
-        Me.IssuerTaxIdBox = New System.Windows.Forms.TextBox()
+        Me.txtObveznikPibJmbg = New System.Windows.Forms.TextBox()
         Me.Label21 = New System.Windows.Forms.Label()
-        Me.IssuerNameBox = New System.Windows.Forms.TextBox()
+        Me.txtObveznikNaziv = New System.Windows.Forms.TextBox()
         Me.Label32 = New System.Windows.Forms.Label()
         Me.Label33 = New System.Windows.Forms.Label()
         Me.txtObveznikSediste = New System.Windows.Forms.TextBox()
@@ -182,15 +182,15 @@ Partial Class ucOneResponce
         Me.Label4.TabIndex = 38
         Me.Label4.Text = "Filijala"
         '
-        'BzkBox
+        'txtBZK
         '
-        Me.BzkBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.BzkBox.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.BzkBox.Location = New System.Drawing.Point(144, 72)
-        Me.BzkBox.Name = "BzkBox"
-        Me.BzkBox.Size = New System.Drawing.Size(128, 22)
-        Me.BzkBox.TabIndex = 51
-        Me.BzkBox.Text = "txtBZK"
+        Me.txtBZK.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.txtBZK.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtBZK.Location = New System.Drawing.Point(144, 72)
+        Me.txtBZK.Name = "txtBZK"
+        Me.txtBZK.Size = New System.Drawing.Size(128, 22)
+        Me.txtBZK.TabIndex = 51
+        Me.txtBZK.Text = "txtBZK"
         '
         'txtPrezime
         '
@@ -282,11 +282,11 @@ Partial Class ucOneResponce
         Me.GroupBox1.Controls.Add(Me.txtOO)
         Me.GroupBox1.Controls.Add(Me.Label5)
         Me.GroupBox1.Controls.Add(Me.txtIspostava)
-        Me.GroupBox1.Controls.Add(Me.JmbgBox)
+        Me.GroupBox1.Controls.Add(Me.txtJMBG)
         Me.GroupBox1.Controls.Add(Me.Label8)
         Me.GroupBox1.Controls.Add(Me.txtLBO)
         Me.GroupBox1.Controls.Add(Me.Label17)
-        Me.GroupBox1.Controls.Add(Me.BzkBox)
+        Me.GroupBox1.Controls.Add(Me.txtBZK)
         Me.GroupBox1.Controls.Add(Me.Label30)
         Me.GroupBox1.Controls.Add(Me.txtPrezime)
         Me.GroupBox1.Controls.Add(Me.Label2)
@@ -551,15 +551,15 @@ Partial Class ucOneResponce
         Me.txtIspostava.TabIndex = 55
         Me.txtIspostava.Text = "txtIspostava"
         '
-        'JmbgBox
+        'txtJMBG
         '
-        Me.JmbgBox.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.JmbgBox.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.JmbgBox.Location = New System.Drawing.Point(8, 112)
-        Me.JmbgBox.Name = "JmbgBox"
-        Me.JmbgBox.Size = New System.Drawing.Size(128, 22)
-        Me.JmbgBox.TabIndex = 53
-        Me.JmbgBox.Text = "txtJMBG"
+        Me.txtJMBG.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.txtJMBG.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtJMBG.Location = New System.Drawing.Point(8, 112)
+        Me.txtJMBG.Name = "txtJMBG"
+        Me.txtJMBG.Size = New System.Drawing.Size(128, 22)
+        Me.txtJMBG.TabIndex = 53
+        Me.txtJMBG.Text = "txtJMBG"
         '
         'Label8
         '
@@ -771,15 +771,15 @@ Partial Class ucOneResponce
         Me.Label14.TabIndex = 85
         Me.Label14.Text = "Država naziv"
         '
-        'CountryCodeBox
+        'txtDrzavaOznaka
         '
-        Me.CountryCodeBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.CountryCodeBox.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.CountryCodeBox.Location = New System.Drawing.Point(8, 152)
-        Me.CountryCodeBox.Name = "CountryCodeBox"
-        Me.CountryCodeBox.Size = New System.Drawing.Size(128, 20)
-        Me.CountryCodeBox.TabIndex = 82
-        Me.CountryCodeBox.Text = "txtDrzavaOznaka"
+        Me.txtDrzavaOznaka.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.txtDrzavaOznaka.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtDrzavaOznaka.Location = New System.Drawing.Point(8, 152)
+        Me.txtDrzavaOznaka.Name = "txtDrzavaOznaka"
+        Me.txtDrzavaOznaka.Size = New System.Drawing.Size(128, 20)
+        Me.txtDrzavaOznaka.TabIndex = 82
+        Me.txtDrzavaOznaka.Text = "txtDrzavaOznaka"
         '
         'Label18
         '
@@ -790,14 +790,14 @@ Partial Class ucOneResponce
         Me.Label18.TabIndex = 81
         Me.Label18.Text = "Država oznaka"
         '
-        'IssuerTaxIdBox
+        'txtObveznikPibJmbg
         '
-        Me.IssuerTaxIdBox.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.IssuerTaxIdBox.Location = New System.Drawing.Point(8, 112)
-        Me.IssuerTaxIdBox.Name = "IssuerTaxIdBox"
-        Me.IssuerTaxIdBox.Size = New System.Drawing.Size(128, 22)
-        Me.IssuerTaxIdBox.TabIndex = 84
-        Me.IssuerTaxIdBox.Text = "txtObveznikPibJmbg"
+        Me.txtObveznikPibJmbg.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtObveznikPibJmbg.Location = New System.Drawing.Point(8, 112)
+        Me.txtObveznikPibJmbg.Name = "txtObveznikPibJmbg"
+        Me.txtObveznikPibJmbg.Size = New System.Drawing.Size(128, 22)
+        Me.txtObveznikPibJmbg.TabIndex = 84
+        Me.txtObveznikPibJmbg.Text = "txtObveznikPibJmbg"
         '
         'Label21
         '
@@ -808,17 +808,17 @@ Partial Class ucOneResponce
         Me.Label21.TabIndex = 83
         Me.Label21.Text = "Obveznik PIB ili JMBG"
         '
-        'IssuerNameBox
+        'txtObveznikNaziv
         '
-        Me.IssuerNameBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+        Me.txtObveznikNaziv.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.IssuerNameBox.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.IssuerNameBox.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.IssuerNameBox.Location = New System.Drawing.Point(8, 32)
-        Me.IssuerNameBox.Name = "IssuerNameBox"
-        Me.IssuerNameBox.Size = New System.Drawing.Size(240, 20)
-        Me.IssuerNameBox.TabIndex = 78
-        Me.IssuerNameBox.Text = "txtObveznikNaziv"
+        Me.txtObveznikNaziv.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.txtObveznikNaziv.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.txtObveznikNaziv.Location = New System.Drawing.Point(8, 32)
+        Me.txtObveznikNaziv.Name = "txtObveznikNaziv"
+        Me.txtObveznikNaziv.Size = New System.Drawing.Size(240, 20)
+        Me.txtObveznikNaziv.TabIndex = 78
+        Me.txtObveznikNaziv.Text = "txtObveznikNaziv"
         '
         'Label32
         '
@@ -857,10 +857,10 @@ Partial Class ucOneResponce
         Me.GroupBox3.Controls.Add(Me.txtObveznikSediste)
         Me.GroupBox3.Controls.Add(Me.Label14)
         Me.GroupBox3.Controls.Add(Me.Label33)
-        Me.GroupBox3.Controls.Add(Me.CountryCodeBox)
+        Me.GroupBox3.Controls.Add(Me.txtDrzavaOznaka)
         Me.GroupBox3.Controls.Add(Me.Label18)
-        Me.GroupBox3.Controls.Add(Me.IssuerNameBox)
-        Me.GroupBox3.Controls.Add(Me.IssuerTaxIdBox)
+        Me.GroupBox3.Controls.Add(Me.txtObveznikNaziv)
+        Me.GroupBox3.Controls.Add(Me.txtObveznikPibJmbg)
         Me.GroupBox3.Controls.Add(Me.Label21)
         Me.GroupBox3.Location = New System.Drawing.Point(584, 128)
         Me.GroupBox3.Name = "GroupBox3"
@@ -942,7 +942,7 @@ Partial Class ucOneResponce
     Friend WithEvents Label17 As System.Windows.Forms.Label
     Friend WithEvents txtFilijala As System.Windows.Forms.TextBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents BzkBox As System.Windows.Forms.TextBox
+    Friend WithEvents txtBZK As System.Windows.Forms.TextBox
     Friend WithEvents txtPrezime As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents txtIme As System.Windows.Forms.TextBox
@@ -957,7 +957,7 @@ Partial Class ucOneResponce
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents txtInternetOdziv As System.Windows.Forms.TextBox
     Friend WithEvents Label7 As System.Windows.Forms.Label
-    Friend WithEvents JmbgBox As System.Windows.Forms.TextBox
+    Friend WithEvents txtJMBG As System.Windows.Forms.TextBox
     Friend WithEvents Label8 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents txtIspostava As System.Windows.Forms.TextBox
@@ -995,11 +995,11 @@ Partial Class ucOneResponce
     Friend WithEvents txtUpozorenje As System.Windows.Forms.TextBox
     Friend WithEvents txtDrzavaNaziv As System.Windows.Forms.TextBox
     Friend WithEvents Label14 As System.Windows.Forms.Label
-    Friend WithEvents CountryCodeBox As System.Windows.Forms.TextBox
+    Friend WithEvents txtDrzavaOznaka As System.Windows.Forms.TextBox
     Friend WithEvents Label18 As System.Windows.Forms.Label
-    Friend WithEvents IssuerTaxIdBox As System.Windows.Forms.TextBox
+    Friend WithEvents txtObveznikPibJmbg As System.Windows.Forms.TextBox
     Friend WithEvents Label21 As System.Windows.Forms.Label
-    Friend WithEvents IssuerNameBox As System.Windows.Forms.TextBox
+    Friend WithEvents txtObveznikNaziv As System.Windows.Forms.TextBox
     Friend WithEvents Label32 As System.Windows.Forms.Label
     Friend WithEvents Label33 As System.Windows.Forms.Label
     Friend WithEvents txtObveznikSediste As System.Windows.Forms.TextBox

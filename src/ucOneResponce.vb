@@ -18,8 +18,8 @@ Public Class ucOneResponce
     ''' </summary>
     Public Sub clearYourSelf()
         txtLBO.Text = ""
-        BzkBox.Text = ""
-        JmbgBox.Text = ""
+        txtBZK.Text = ""
+        txtJMBG.Text = ""
         txtPrezime.Text = ""
         txtIme.Text = ""
         txtFilijala.Text = ""
@@ -47,10 +47,10 @@ Public Class ucOneResponce
         txtImeNosioca.Text = ""
         txtUpozorenje.Text = ""
 
-        CountryCodeBox.Text = ""
+        txtDrzavaOznaka.Text = ""
         txtDrzavaNaziv.Text = ""
-        IssuerTaxIdBox.Text = ""
-        IssuerNameBox.Text = ""
+        txtObveznikPibJmbg.Text = ""
+        txtObveznikNaziv.Text = ""
         txtObveznikSediste.Text = ""
         txtAktivnaPolisa.Text = ""
         txtOOCR.Text = ""
@@ -80,14 +80,14 @@ Public Class ucOneResponce
             With inResponce
                 txtBroj.Text = .broj
                 txtBZKNosioca.Text = .brojZkNnosilac
-                BzkBox.Text = .brojZk
+                txtBZK.Text = .brojZk
                 txtDatumOdjave.Text = getDateYYYY_MM_DD_to_DD_MM_YYYY(.datumOdjave)
                 txtDatumPonistavanja.Text = getDateYYYY_MM_DD_to_DD_MM_YYYY(.datumPonistavanja)
                 txtFilijala.Text = .filijala
                 txtIme.Text = .ime
                 txtImeNosioca.Text = .imeNosioca
                 txtIspostava.Text = .ispostava
-                JmbgBox.Text = .jmbg
+                txtJMBG.Text = .jmbg
                 txtJMBGNosioca.Text = .jmbgNosioca
                 txtLBO.Text = .lbo
                 txtLBONosioca.Text = .lboNosilac
@@ -109,10 +109,10 @@ Public Class ucOneResponce
             ' The payer is read after the insured person, so if inResponce is Nothing the payer
             ' boxes also stay empty.
             With inResponceFObv
-                CountryCodeBox.Text = .drzavaOznaka
+                txtDrzavaOznaka.Text = .drzavaOznaka
                 txtDrzavaNaziv.Text = .drzavaNaziv
-                IssuerTaxIdBox.Text = .obveznikPibJmbg
-                IssuerNameBox.Text = .obveznikNaziv
+                txtObveznikPibJmbg.Text = .obveznikPibJmbg
+                txtObveznikNaziv.Text = .obveznikNaziv
                 txtObveznikSediste.Text = .obveznikSediste
             End With
 
@@ -127,9 +127,9 @@ Public Class ucOneResponce
     ''' <summary>
     ''' Only the boxes in this Handles list copy on double-click; a new box must be added here.
     ''' </summary>
-    Private Sub txtBroj_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBroj.DoubleClick, BzkBox.DoubleClick, txtBZKNosioca.DoubleClick, txtDatumOdjave.DoubleClick, _
+    Private Sub txtBroj_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtBroj.DoubleClick, txtBZK.DoubleClick, txtBZKNosioca.DoubleClick, txtDatumOdjave.DoubleClick, _
     txtDatumPonistavanja.DoubleClick, txtFilijala.DoubleClick, txtIme.DoubleClick, txtImeNosioca.DoubleClick, _
-    txtIspostava.DoubleClick, JmbgBox.DoubleClick, txtJMBGNosioca.DoubleClick, txtLBO.DoubleClick, txtLBONosioca.DoubleClick, _
+    txtIspostava.DoubleClick, txtJMBG.DoubleClick, txtJMBGNosioca.DoubleClick, txtLBO.DoubleClick, txtLBONosioca.DoubleClick, _
     txtOO.DoubleClick, txtPOO.DoubleClick, txtOpstina.DoubleClick, txtOverenaDo.DoubleClick, txtPrezime.DoubleClick, _
     txtPrezimeNosioca.DoubleClick, txtSrednjeIme.DoubleClick, txtSrodstvo.DoubleClick, txtTrajno.DoubleClick, txtUlica.DoubleClick, _
     txtUpozorenje.DoubleClick, txtGreska.DoubleClick, txtDatumVremeZahteva.DoubleClick, txtVremeOdgovora.DoubleClick, txtInternetOdziv.DoubleClick

@@ -30,16 +30,16 @@ Public Class ServiceTests
         Dim uc As ucOneResponce = f.UcOneResponce1
         Assert.Equal("12345678901", f.txtLBO.Text)
         Assert.Equal({"Petar", "Marko", "Petrović", "12345678901", "100200300", "0101980710018", New Date(2027, 6, 30).ToShortDateString, ""},
-                     {uc.txtIme.Text, uc.txtSrednjeIme.Text, uc.txtPrezime.Text, uc.txtLBO.Text, uc.BzkBox.Text, uc.JmbgBox.Text, uc.txtOverenaDo.Text, uc.txtDatumOdjave.Text})
+                     {uc.txtIme.Text, uc.txtSrednjeIme.Text, uc.txtPrezime.Text, uc.txtLBO.Text, uc.txtBZK.Text, uc.txtJMBG.Text, uc.txtOverenaDo.Text, uc.txtDatumOdjave.Text})
         Assert.Equal({"RS", "Srbija", "100123456", "Primer d.o.o.", "Beograd"},
-                     {uc.CountryCodeBox.Text, uc.txtDrzavaNaziv.Text, uc.IssuerTaxIdBox.Text, uc.IssuerNameBox.Text, uc.txtObveznikSediste.Text})
+                     {uc.txtDrzavaOznaka.Text, uc.txtDrzavaNaziv.Text, uc.txtObveznikPibJmbg.Text, uc.txtObveznikNaziv.Text, uc.txtObveznikSediste.Text})
         Assert.Contains("""brojZk"":""100200300""", IO.File.ReadAllText("zk_FResponse.json"))
         Assert.Contains("""obveznikNaziv"":""Primer d.o.o.""", IO.File.ReadAllText("zk_obveznik_FObvResponse.json"))
 
         f.txtBZK.Text = "400500600"
         f.btnTestByLBO.PerformClick()
         Assert.Equal("", uc.txtIme.Text)
-        Assert.Equal("", uc.IssuerNameBox.Text)
+        Assert.Equal("", uc.txtObveznikNaziv.Text)
     End Sub
 
     <Fact>

@@ -33,7 +33,7 @@ Partial Class ucOneResponce
         Me.txtPrezime = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.txtIme = New System.Windows.Forms.TextBox()
-        Me.lblPrpffession = New System.Windows.Forms.Label()
+        Me.lblSrednjeIme = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.Label30 = New System.Windows.Forms.Label()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
@@ -224,15 +224,15 @@ Partial Class ucOneResponce
         Me.txtIme.TabIndex = 37
         Me.txtIme.Text = "txtIme"
         '
-        'lblPrpffession
+        'lblSrednjeIme
         '
-        Me.lblPrpffession.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
-        Me.lblPrpffession.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.lblPrpffession.Location = New System.Drawing.Point(8, 216)
-        Me.lblPrpffession.Name = "lblPrpffession"
-        Me.lblPrpffession.Size = New System.Drawing.Size(128, 16)
-        Me.lblPrpffession.TabIndex = 40
-        Me.lblPrpffession.Text = "SrednjeIme"
+        Me.lblSrednjeIme.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.lblSrednjeIme.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.lblSrednjeIme.Location = New System.Drawing.Point(8, 216)
+        Me.lblSrednjeIme.Name = "lblSrednjeIme"
+        Me.lblSrednjeIme.Size = New System.Drawing.Size(128, 16)
+        Me.lblSrednjeIme.TabIndex = 40
+        Me.lblSrednjeIme.Text = "SrednjeIme"
         '
         'Label2
         '
@@ -292,7 +292,7 @@ Partial Class ucOneResponce
         Me.GroupBox1.Controls.Add(Me.Label2)
         Me.GroupBox1.Controls.Add(Me.Label1)
         Me.GroupBox1.Controls.Add(Me.txtIme)
-        Me.GroupBox1.Controls.Add(Me.lblPrpffession)
+        Me.GroupBox1.Controls.Add(Me.lblSrednjeIme)
         Me.GroupBox1.Controls.Add(Me.txtSrednjeIme)
         Me.GroupBox1.Controls.Add(Me.Label4)
         Me.GroupBox1.Controls.Add(Me.txtFilijala)
@@ -946,7 +946,7 @@ Partial Class ucOneResponce
     Friend WithEvents txtPrezime As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents txtIme As System.Windows.Forms.TextBox
-    Friend WithEvents lblPrpffession As System.Windows.Forms.Label
+    Friend WithEvents lblSrednjeIme As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents Label30 As System.Windows.Forms.Label
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox

@@ -24,8 +24,6 @@ Public Class frmMain
         Dim peltenexRFZOWebServisINI As New IniFile(peltenexRFZOWebServisIniFileName, True)
         Try
             Dim k As Key
-            Dim s As Section
-            s = New Section(mainSection, False)
             If peltenexRFZOWebServisINI.GetSections.Count = 0 Then
                 peltenexRFZOWebServisINI.AddSection(mainSection, False)
                 peltenexRFZOWebServisINI.Save(peltenexRFZOWebServisIniFileName)

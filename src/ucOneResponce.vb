@@ -134,10 +134,8 @@ Public Class ucOneResponce
     txtPrezimeNosioca.DoubleClick, txtSrednjeIme.DoubleClick, txtSrodstvo.DoubleClick, txtTrajno.DoubleClick, txtUlica.DoubleClick, _
     txtUpozorenje.DoubleClick, txtGreska.DoubleClick, txtDatumVremeZahteva.DoubleClick, txtVremeOdgovora.DoubleClick, txtInternetOdziv.DoubleClick
         Try
-            Dim command As TextBox = CType(sender, TextBox)
-
             ' A clipboard failure is ignored and leaves the clipboard unchanged.
-            Clipboard.SetDataObject(command.Text)
+            Clipboard.SetDataObject(CType(sender, TextBox).Text)
         Catch ex As Exception
 
         End Try

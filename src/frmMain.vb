@@ -156,10 +156,10 @@ Public Class frmMain
     Private Sub doTest(currLBO As String, currBZK As String, ByRef currUcOneResponce As ucOneResponce, currApyKey As String)
         Dim t0, t1 As Date
         Dim dltT As Decimal
-        Dim lbd As String
+        Dim greska As String
         Try
             currUcOneResponce.clearYourSelf()
-            lbd = ""
+            greska = ""
             Dim _getInsuranceDataFResponse As New GetInsuranceDataFResponse
             Dim _getInsuranceDataFObvResponse As New GetInsuranceDataFObvResponse
             Try
@@ -173,12 +173,12 @@ Public Class frmMain
                 End If
                 t1 = Now
                 dltT = CDec((t1.Ticks - t0.Ticks) / 10000)
-                currUcOneResponce.fillForm(_getInsuranceDataFResponse, lbd, t0, t1, dltT, _getInsuranceDataFObvResponse)
+                currUcOneResponce.fillForm(_getInsuranceDataFResponse, greska, t0, t1, dltT, _getInsuranceDataFObvResponse)
             Catch ex As Exception
-                lbd = ex.Message
+                greska = ex.Message
                 t1 = Now
                 dltT = CDec((t1.Ticks - t0.Ticks) / 10000)
-                currUcOneResponce.fillForm(Nothing, lbd, t0, t1, dltT, Nothing)
+                currUcOneResponce.fillForm(Nothing, greska, t0, t1, dltT, Nothing)
             Finally
 
             End Try
@@ -190,9 +190,9 @@ Public Class frmMain
     Private Sub doTestRIL_LBO(currLBO As String, currJMBG As String, ByRef currUcOneResponceRIL As ucOneResponceRIL, currApyKey As String)
         Dim t0, t1 As Date
         Dim dltT As Decimal
-        Dim lbd As String
+        Dim greska As String
         Try
-            lbd = ""
+            greska = ""
             currUcOneResponceRIL.clearYourSelf()
             Dim _izabraniLekarResponse As New IzabraniLekarResponse
             Try
@@ -204,7 +204,7 @@ Public Class frmMain
                     _izabraniLekarResponse = common.getIzabraniLekariByLBO_JMBG(currApyKey, req)
                     t1 = Now
                     dltT = CDec((t1.Ticks - t0.Ticks) / 10000)
-                    currUcOneResponceRIL.fillForm(_izabraniLekarResponse, lbd, t0, t1, dltT)
+                    currUcOneResponceRIL.fillForm(_izabraniLekarResponse, greska, t0, t1, dltT)
                 Catch ex As Exception
                     currUcOneResponceRIL.fillForm(Nothing, ex.Message, Now, Now, 0)
 
@@ -212,12 +212,12 @@ Public Class frmMain
                 End Try
                 t1 = Now
                 dltT = CDec((t1.Ticks - t0.Ticks) / 10000)
-                currUcOneResponceRIL.fillForm(_izabraniLekarResponse, lbd, t0, t1, dltT)
+                currUcOneResponceRIL.fillForm(_izabraniLekarResponse, greska, t0, t1, dltT)
             Catch ex As Exception
-                lbd = ex.Message
+                greska = ex.Message
                 t1 = Now
                 dltT = CDec((t1.Ticks - t0.Ticks) / 10000)
-                currUcOneResponceRIL.fillForm(Nothing, lbd, t0, t1, dltT)
+                currUcOneResponceRIL.fillForm(Nothing, greska, t0, t1, dltT)
             Finally
 
             End Try
@@ -244,9 +244,9 @@ Public Class frmMain
     Private Sub doTestRIL_LBO_JMBG(currLBO As String, currJMBG As String, ByRef currUcOneResponceRIL As ucOneResponceRIL, currApyKey As String)
         Dim t0, t1 As Date
         Dim dltT As Decimal
-        Dim lbd As String
+        Dim greska As String
         Try
-            lbd = ""
+            greska = ""
             currUcOneResponceRIL.clearYourSelf()
             Dim _izabraniLekarResponse As New IzabraniLekarResponse
             Try
@@ -260,19 +260,19 @@ Public Class frmMain
                     End If
                     t1 = Now
                     dltT = CDec((t1.Ticks - t0.Ticks) / 10000)
-                    currUcOneResponceRIL.fillForm(_izabraniLekarResponse, lbd, t0, t1, dltT)
+                    currUcOneResponceRIL.fillForm(_izabraniLekarResponse, greska, t0, t1, dltT)
                 Catch ex As Exception
                     currUcOneResponceRIL.fillForm(Nothing, ex.Message, Now, Now, 0)
                     Exit Sub
                 End Try
                 t1 = Now
                 dltT = CDec((t1.Ticks - t0.Ticks) / 10000)
-                currUcOneResponceRIL.fillForm(_izabraniLekarResponse, lbd, t0, t1, dltT)
+                currUcOneResponceRIL.fillForm(_izabraniLekarResponse, greska, t0, t1, dltT)
             Catch ex As Exception
-                lbd = ex.Message
+                greska = ex.Message
                 t1 = Now
                 dltT = CDec((t1.Ticks - t0.Ticks) / 10000)
-                currUcOneResponceRIL.fillForm(Nothing, lbd, t0, t1, dltT)
+                currUcOneResponceRIL.fillForm(Nothing, greska, t0, t1, dltT)
             Finally
 
             End Try

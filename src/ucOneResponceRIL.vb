@@ -53,18 +53,18 @@ Public Class ucOneResponceRIL
 
             Dim lvIzv As ListViewItem
 
-            For Each pregled As classes.IzabraniLekarResponseElement In inResponce.izabraniLekari
+            For Each izabraniLekar As classes.IzabraniLekarResponseElement In inResponce.izabraniLekari
 
                 lvIzv = New ListViewItem()
-                lvIzv.Text = getDateYYYY_MM_DD_to_DD_MM_YYYY(pregled.vaziOd)
+                lvIzv.Text = getDateYYYY_MM_DD_to_DD_MM_YYYY(izabraniLekar.vaziOd)
 
-                lvIzv.SubItems.Add(pregled.prezimeLekara.Trim & " " & pregled.imeLekara.Trim)
+                lvIzv.SubItems.Add(izabraniLekar.prezimeLekara.Trim & " " & izabraniLekar.imeLekara.Trim)
                 ' Sub-item order must match the column order set up in lvIzjave.
-                lvIzv.SubItems.Add(pregled.nazivSpecijalnostiLekara)
-                lvIzv.SubItems.Add(pregled.nazivUstanoveLekara)
-                lvIzv.SubItems.Add(pregled.idBrojLekara)
-                lvIzv.SubItems.Add(pregled.sifraSpecijalnostiLekara)
-                lvIzv.SubItems.Add(pregled.sifraUstanoveLekara)
+                lvIzv.SubItems.Add(izabraniLekar.nazivSpecijalnostiLekara)
+                lvIzv.SubItems.Add(izabraniLekar.nazivUstanoveLekara)
+                lvIzv.SubItems.Add(izabraniLekar.idBrojLekara)
+                lvIzv.SubItems.Add(izabraniLekar.sifraSpecijalnostiLekara)
+                lvIzv.SubItems.Add(izabraniLekar.sifraUstanoveLekara)
 
                 lvIzjave.Items.Add(lvIzv)
 

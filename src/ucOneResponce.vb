@@ -157,9 +157,9 @@ Public Class ucOneResponce
                 Dim dStr As String = inDateSplit(2)
                 Dim d As Integer = Integer.Parse(dStr.Split(New Char() {" "})(0))
 
-                Dim vrok As New Date(y, m, d)
+                Dim vrDat As New Date(y, m, d)
 
-                getDateYYYY_MM_DD_to_DD_MM_YYYY = vrok.ToShortDateString
+                getDateYYYY_MM_DD_to_DD_MM_YYYY = vrDat.ToShortDateString
             End If
 
         Catch ex As Exception
@@ -178,8 +178,8 @@ Public Class ucOneResponce
 
 
             If inDateString.Trim.Length > 0 Then
-                Dim vrok As String() = inDateString.Split(New Char() {"-"})
-                For Each item As String In vrok
+                Dim inDateSplit As String() = inDateString.Split(New Char() {"-"})
+                For Each item As String In inDateSplit
                     outDate = item & "." & outDate
                 Next
             End If
